@@ -162,11 +162,13 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' Drawing done through CreateGraphics is wiped by a repaint. Re-arming the timer redraws it
-    ''' once the form's own paint has finished.
+    ''' once the form's own paint, or that of the palette or a slider strip, has finished.
     ''' </summary>
     Private Sub FormMain_Paint(ByVal sender As System.Object, _
                                ByVal e As System.Windows.Forms.PaintEventArgs) _
-                              Handles Me.Paint
+                              Handles Me.Paint, ColorPalette.Paint, _
+                              RedPicture.Paint, GreenPicture.Paint, BluePicture.Paint, _
+                              HuePicture.Paint, SatPicture.Paint, ValuePicture.Paint
 
         Timer1.Interval = 10
         Timer1.Enabled = True

@@ -1,0 +1,30 @@
+''' <summary>
+''' Shows the main form as the program does and raises a control's protected On... method, so
+''' that the form's own Handles wiring runs as it does for a user's input.
+''' </summary>
+Friend Module FormHelpers
+
+    Sub WithForm(ByVal test As Action(Of ColorPalette.FormMain))
+        Dim form As ColorPalette.FormMain = ColorPalette.My.MyProject.Forms.FormMain
+        Try
+            form.Show()
+            test(form)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or _
+            Reflection.BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Types into a box: the form's active control first, then its text, as a key press does.
+    ''' </summary>
+    Sub Type(ByVal form As Form, ByVal box As TextBox, ByVal text As String)
+        form.ActiveControl = box
+        box.Text = text
+    End Sub
+
+End Module
