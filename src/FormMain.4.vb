@@ -222,8 +222,8 @@ next_char:
     End Sub
 
     ''' <summary>
-    ''' Hue is limited to 0..360. A character that is not a digit, or one that takes the value past
-    ''' 360, is removed from the end.
+    ''' Hue is limited to 0..359, like its bar. A character that is not a digit, or one that takes
+    ''' the value past 359, is removed from the end.
     ''' </summary>
     Private Sub HueData_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HueData.TextChanged
 
@@ -248,7 +248,7 @@ next_char:
         End If
 
         value = CInt(workstr)
-        If Not (value >= 0 And value <= 360) Then
+        If Not (value >= 0 And value <= 359) Then
             workstr = HueData.Text
             entry_len = workstr.Length
             entry_len = entry_len - 1

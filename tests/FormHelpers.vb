@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Shows the main form as the program does and raises a control's protected On... method, so
 ''' that the form's own Handles wiring runs as it does for a user's input.
@@ -26,5 +28,21 @@ Friend Module FormHelpers
         form.ActiveControl = box
         box.Text = text
     End Sub
+
+    ''' <summary>
+    ''' Moves a bar as a drag does: its value first, then its Scroll event.
+    ''' </summary>
+    Sub Scroll(ByVal bar As TrackBar, ByVal value As Integer)
+        bar.Value = value
+        Raise(bar, "OnScroll", EventArgs.Empty)
+    End Sub
+
+    Function RgbBoxes(ByVal form As ColorPalette.FormMain) As String()
+        Return {form.RedData.Text, form.GreenData.Text, form.BlueData.Text}
+    End Function
+
+    Function RgbBars(ByVal form As ColorPalette.FormMain) As Integer()
+        Return {form.RedBar.Value, form.GreenBar.Value, form.BlueBar.Value}
+    End Function
 
 End Module
