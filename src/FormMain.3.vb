@@ -651,11 +651,13 @@ Partial Public Class FormMain
                     MyLength = InString.Length
                     MyLength = MyLength - 1
                     InString = Strings.Left(InString, MyLength)
+                    RedData.Text = InString
                 End If
             Else
                 MyLength = InString.Length
                 MyLength = MyLength - 1
                 InString = Strings.Left(InString, MyLength)
+                RedData.Text = InString
             End If
 
             If MyLength > 0 Then
@@ -786,11 +788,13 @@ Partial Public Class FormMain
                     MyLength = InString.Length
                     MyLength = MyLength - 1
                     InString = Strings.Left(InString, MyLength)
+                    GreenData.Text = InString
                 End If
             Else
                 MyLength = InString.Length
                 MyLength = MyLength - 1
                 InString = Strings.Left(InString, MyLength)
+                GreenData.Text = InString
             End If
 
             If MyLength > 0 Then

@@ -14,4 +14,21 @@ Public Class TypedBoxTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RedAndGreenBoxesDropARejectedCharacter()
+        WithForm(Sub(form)
+                     Type(form, form.RedData, "3")
+                     Type(form, form.RedData, "3a")
+                     Assert.Equal("3", form.RedData.Text)
+                     Assert.Equal(3, form.RedBar.Value)
+                     Assert.Equal("03", form.RedDataHex.Text)
+
+                     For Each text As String In {"3", "30", "300"}
+                         Type(form, form.GreenData, text)
+                     Next
+                     Assert.Equal("30", form.GreenData.Text)
+                     Assert.Equal(30, form.GreenBar.Value)
+                 End Sub)
+    End Sub
+
 End Class
