@@ -530,7 +530,6 @@ Partial Public Class FormMain
         TextBox8R.Text = Format(Picked.R, "")
         TextBox8G.Text = Format(Picked.G, "")
         TextBox8B.Text = Format(Picked.B, "")
-        TextBox5B.Text = com_string
         Saved(7) = Picked
 
         PictureBox8.BackColor = ColorTranslator.FromOle(RGB(Picked.R, Picked.G, Picked.B))
@@ -547,7 +546,6 @@ Partial Public Class FormMain
         TextBox9R.Text = Format(Picked.R, "")
         TextBox9G.Text = Format(Picked.G, "")
         TextBox9B.Text = Format(Picked.B, "")
-        TextBox5G.Text = com_string
         Saved(8) = Picked
 
         PictureBox9.BackColor = ColorTranslator.FromOle(RGB(Picked.R, Picked.G, Picked.B))
@@ -564,7 +562,6 @@ Partial Public Class FormMain
         TextBox10R.Text = Format(Picked.R, "")
         TextBox10G.Text = Format(Picked.G, "")
         TextBox10B.Text = Format(Picked.B, "")
-        TextBox5R.Text = com_string
         Saved(9) = Picked
 
         PictureBox10.BackColor = ColorTranslator.FromOle(RGB(Picked.R, Picked.G, Picked.B))
