@@ -257,9 +257,11 @@ next_char:
             GoTo gotit
         End If
 
-        ' HSVtoRGB reads the Hue, Saturation and Brightness fields, so the other two keep their
-        ' last values.
+        ' HSVtoRGB reads the Hue, Saturation and Brightness fields, so the other two are taken
+        ' from their bars, as the scroll handlers do.
         Hue = value
+        Saturation = SatBar.Value
+        Brightness = ValueBar.Value
 
         HueBar.Value = Hue
 
@@ -326,7 +328,9 @@ gotit:
             GoTo gotit
         End If
 
+        Hue = HueBar.Value
         Saturation = value
+        Brightness = ValueBar.Value
 
         SatBar.Value = Saturation
 
@@ -388,6 +392,8 @@ gotit:
             GoTo gotit
         End If
 
+        Hue = HueBar.Value
+        Saturation = SatBar.Value
         Brightness = value
 
         ValueBar.Value = Brightness

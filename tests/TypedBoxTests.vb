@@ -31,4 +31,31 @@ Public Class TypedBoxTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TypedHueTakesSaturationAndValueFromTheirBars()
+        WithForm(Sub(form)
+                     Scroll(form.RedBar, 0)
+                     For Each text As String In {"2", "20", "200"}
+                         Type(form, form.HueData, text)
+                     Next
+                     Assert.Equal({"0", "170", "255"}, RgbBoxes(form))
+                     Assert.Equal({0, 170, 255}, RgbBars(form))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TypedSaturationAndValueTakeTheOthersFromTheirBars()
+        WithForm(Sub(form)
+                     Scroll(form.RedBar, 0)
+                     Type(form, form.SatData, "5")
+                     Type(form, form.SatData, "50")
+                     Assert.Equal({"128", "255", "255"}, RgbBoxes(form))
+
+                     Scroll(form.GreenBar, 0)
+                     Type(form, form.ValueData, "5")
+                     Type(form, form.ValueData, "50")
+                     Assert.Equal({"64", "0", "128"}, RgbBoxes(form))
+                 End Sub)
+    End Sub
+
 End Class
