@@ -37,6 +37,10 @@ Friend Module FormHelpers
         Raise(bar, "OnScroll", EventArgs.Empty)
     End Sub
 
+    Function LeftButtonAt(ByVal x As Integer, ByVal y As Integer, ByVal clicks As Integer) As MouseEventArgs
+        Return New MouseEventArgs(MouseButtons.Left, clicks, x, y, 0)
+    End Function
+
     Function RgbBoxes(ByVal form As ColorPalette.FormMain) As String()
         Return {form.RedData.Text, form.GreenData.Text, form.BlueData.Text}
     End Function

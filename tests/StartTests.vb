@@ -25,4 +25,12 @@ Public Class StartTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ExitButtonEndsTheApplication()
+        WithForm(Sub(form)
+                     form.ExitButton.PerformClick()
+                     Assert.DoesNotContain(form, Application.OpenForms.Cast(Of Form)())
+                 End Sub)
+    End Sub
+
 End Class

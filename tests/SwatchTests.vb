@@ -4,6 +4,17 @@
 Public Class SwatchTests
 
     <Fact>
+    Public Sub ClickOnASwatchSavesThePickedColour()
+        WithForm(Sub(form)
+                     Raise(form.ColorPalette, "OnMouseClick", LeftButtonAt(383, 514, 1))
+                     Raise(form.PictureBox1, "OnClick", EventArgs.Empty)
+                     Assert.Equal({"FF8080", "255", "128", "128"},
+                                  {form.TextBox1.Text, form.TextBox1R.Text, form.TextBox1G.Text, form.TextBox1B.Text})
+                     Assert.Equal(Color.FromArgb(255, 128, 128).ToArgb(), form.PictureBox1.BackColor.ToArgb())
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SavingIntoALaterSwatchLeavesSwatchFiveAlone()
         WithForm(Sub(form)
                      Scroll(form.RedBar, 0)

@@ -58,4 +58,19 @@ Public Class TypedBoxTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub GreenHexBoxTakesHexAndDropsTheRest()
+        WithForm(Sub(form)
+                     Type(form, form.GreenDataHex, "7")
+                     Type(form, form.GreenDataHex, "7f")
+                     Assert.Equal("7F", form.GreenDataHex.Text)
+                     Assert.Equal(127, form.GreenBar.Value)
+                     Assert.Equal("127", form.GreenData.Text)
+
+                     Type(form, form.GreenDataHex, "1")
+                     Type(form, form.GreenDataHex, "1g")
+                     Assert.Equal("1", form.GreenDataHex.Text)
+                 End Sub)
+    End Sub
+
 End Class
