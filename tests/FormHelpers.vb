@@ -22,11 +22,14 @@ Friend Module FormHelpers
     End Sub
 
     ''' <summary>
-    ''' Types into a box: the form's active control first, then its text, as a key press does.
+    ''' Types text into a box as keys do: the box becomes the form's active control, then its text
+    ''' grows one character at a time.
     ''' </summary>
     Sub Type(ByVal form As Form, ByVal box As TextBox, ByVal text As String)
         form.ActiveControl = box
-        box.Text = text
+        For length As Integer = 1 To text.Length
+            box.Text = text.Substring(0, length)
+        Next
     End Sub
 
     ''' <summary>

@@ -6,9 +6,7 @@ Public Class TypedBoxTests
     <Fact>
     Public Sub HueBoxCutsBack360To36()
         WithForm(Sub(form)
-                     For Each text As String In {"3", "36", "360"}
-                         Type(form, form.HueData, text)
-                     Next
+                     Type(form, form.HueData, "360")
                      Assert.Equal("36", form.HueData.Text)
                      Assert.Equal(36, form.HueBar.Value)
                  End Sub)
@@ -17,15 +15,12 @@ Public Class TypedBoxTests
     <Fact>
     Public Sub RedAndGreenBoxesDropARejectedCharacter()
         WithForm(Sub(form)
-                     Type(form, form.RedData, "3")
                      Type(form, form.RedData, "3a")
                      Assert.Equal("3", form.RedData.Text)
                      Assert.Equal(3, form.RedBar.Value)
                      Assert.Equal("03", form.RedDataHex.Text)
 
-                     For Each text As String In {"3", "30", "300"}
-                         Type(form, form.GreenData, text)
-                     Next
+                     Type(form, form.GreenData, "300")
                      Assert.Equal("30", form.GreenData.Text)
                      Assert.Equal(30, form.GreenBar.Value)
                  End Sub)
@@ -35,9 +30,7 @@ Public Class TypedBoxTests
     Public Sub TypedHueTakesSaturationAndValueFromTheirBars()
         WithForm(Sub(form)
                      Scroll(form.RedBar, 0)
-                     For Each text As String In {"2", "20", "200"}
-                         Type(form, form.HueData, text)
-                     Next
+                     Type(form, form.HueData, "200")
                      Assert.Equal({"0", "170", "255"}, RgbBoxes(form))
                      Assert.Equal({0, 170, 255}, RgbBars(form))
                  End Sub)
@@ -47,12 +40,10 @@ Public Class TypedBoxTests
     Public Sub TypedSaturationAndValueTakeTheOthersFromTheirBars()
         WithForm(Sub(form)
                      Scroll(form.RedBar, 0)
-                     Type(form, form.SatData, "5")
                      Type(form, form.SatData, "50")
                      Assert.Equal({"128", "255", "255"}, RgbBoxes(form))
 
                      Scroll(form.GreenBar, 0)
-                     Type(form, form.ValueData, "5")
                      Type(form, form.ValueData, "50")
                      Assert.Equal({"64", "0", "128"}, RgbBoxes(form))
                  End Sub)
@@ -61,13 +52,11 @@ Public Class TypedBoxTests
     <Fact>
     Public Sub GreenHexBoxTakesHexAndDropsTheRest()
         WithForm(Sub(form)
-                     Type(form, form.GreenDataHex, "7")
                      Type(form, form.GreenDataHex, "7f")
                      Assert.Equal("7F", form.GreenDataHex.Text)
                      Assert.Equal(127, form.GreenBar.Value)
                      Assert.Equal("127", form.GreenData.Text)
 
-                     Type(form, form.GreenDataHex, "1")
                      Type(form, form.GreenDataHex, "1g")
                      Assert.Equal("1", form.GreenDataHex.Text)
                  End Sub)
