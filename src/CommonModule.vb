@@ -284,8 +284,9 @@ Module CommonModule
         S /= 100
         V /= 100
 
+        ' Hue 360 is the same place on the wheel as 0; left as 360 it would give sector 6 below.
         If Hue = 360 Then
-            Hue = Hue
+            H = 0
         End If
         If S > 0 Then
 

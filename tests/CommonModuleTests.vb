@@ -38,6 +38,7 @@ Public Class CommonModuleTests
         Assert.Equal({128, 0, 255}, Rgb(ColorPalette.HSVtoRGB(270, 100, 100)))
         Assert.Equal({255, 0, 128}, Rgb(ColorPalette.HSVtoRGB(330, 100, 100)))
         Assert.Equal({128, 128, 128}, Rgb(ColorPalette.HSVtoRGB(200, 0, 50)))
+        Assert.Equal({255, 0, 0}, Rgb(ColorPalette.HSVtoRGB(360, 100, 100)))
     End Sub
 
     <Fact>
