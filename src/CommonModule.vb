@@ -212,7 +212,7 @@ Module CommonModule
 
         Select Case 1
             Case 1
-                RGBtoYCrCb.Yc = 0.298912 * R + 0.586611 * G + 0.114477 * B + 16
+                RGBtoYCrCb.Yc = 0.298912 * R + 0.586611 * G + 0.114477 * B
                 RGBtoYCrCb.Cr = +0.5 * R - 0.418358 * G - 0.081642 * B + 128
                 RGBtoYCrCb.Cb = -0.168777 * R - 0.331223 * G + 0.5 * B + 128
             Case 2
@@ -230,7 +230,7 @@ Module CommonModule
                 RGBtoYCrCb.Cb = -0.168777 * R - 0.331223 * G + 0.5 * B
         End Select
 
-        ' Yc carries a +16 offset, so white gives 255 + 16 = 271, which is clamped to 255.
+        ' These full-range weights sum to 1, so Yc runs 0..255 with no offset and white gives 255.
         If RGBtoYCrCb.Yc < 0 Then
             RGBtoYCrCb.Yc = 0
         End If

@@ -42,11 +42,12 @@ Public Class CommonModuleTests
     End Sub
 
     <Fact>
-    Public Sub RgbToYCrCbClampsAtWhiteAndPureRed()
+    Public Sub RgbToYCrCbKeepsLightGreysApartAndClampsPureRed()
         Dim white As ColorPalette.CommonModule.ColorData = ColorPalette.RGBtoYCrCb(255, 255, 255)
         Assert.Equal({255, 128, 128}, {white.Yc, white.Cr, white.Cb})
+        Assert.Equal(240, ColorPalette.RGBtoYCrCb(240, 240, 240).Yc)
         Dim red As ColorPalette.CommonModule.ColorData = ColorPalette.RGBtoYCrCb(255, 0, 0)
-        Assert.Equal({92, 255, 85}, {red.Yc, red.Cr, red.Cb})
+        Assert.Equal({76, 255, 85}, {red.Yc, red.Cr, red.Cb})
     End Sub
 
     <Fact>
