@@ -165,24 +165,24 @@ Partial Public Class FormMain
         If Red > Green Then
             If Red > Blue Then
                 Max = 1
-                ' Each step lowers a channel by a hundredth of its distance from 255. For pure
-                ' red, green and blue fall by 2.55 a step and reach 0 after 100 steps.
-                GreenInc = (255 - Green) / 100
-                BlueInc = (255 - Blue) / 100
+                ' Each step lowers a channel by a 255th of its distance from 255, so the strip's
+                ' 255 steps end on the pure hue. For pure red, green and blue fall by 1 a step.
+                GreenInc = (255 - Green) / 255
+                BlueInc = (255 - Blue) / 255
             Else
                 Max = 3
-                RedInc = (255 - Red) / 100
-                GreenInc = (255 - Green) / 100
+                RedInc = (255 - Red) / 255
+                GreenInc = (255 - Green) / 255
             End If
         Else
             If Green > Blue Then
                 Max = 2
-                RedInc = (255 - Red) / 100
-                BlueInc = (255 - Blue) / 100
+                RedInc = (255 - Red) / 255
+                BlueInc = (255 - Blue) / 255
             Else
                 Max = 3
-                RedInc = (255 - Red) / 100
-                GreenInc = (255 - Green) / 100
+                RedInc = (255 - Red) / 255
+                GreenInc = (255 - Green) / 255
             End If
         End If
 

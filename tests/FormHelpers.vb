@@ -40,6 +40,24 @@ Friend Module FormHelpers
         Raise(bar, "OnScroll", EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' Reads one pixel of a control from the X display, once pending paints and the form's redraw
+    ''' timer have run.
+    ''' </summary>
+    Function ScreenPixel(ByVal target As Control, ByVal x As Integer, ByVal y As Integer) As Integer()
+        Dim until As Date = Now.AddMilliseconds(300)
+        Do While Now < until
+            Application.DoEvents()
+        Loop
+        Using shot As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(shot)
+                g.CopyFromScreen(target.PointToScreen(New Point(x, y)), Point.Empty, New Size(1, 1))
+            End Using
+            Dim pixel As Color = shot.GetPixel(0, 0)
+            Return {pixel.R, pixel.G, pixel.B}
+        End Using
+    End Function
+
     Function LeftButtonAt(ByVal x As Integer, ByVal y As Integer, ByVal clicks As Integer) As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, clicks, x, y, 0)
     End Function

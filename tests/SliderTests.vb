@@ -22,6 +22,8 @@ Public Class SliderTests
                      Assert.Equal({255, 128, 0}, RgbBars(form))
                      Assert.Equal({"255", "128", "0"}, RgbBoxes(form))
                      Assert.Equal("FF8000", form.RedDataHex.Text & form.GreenDataHex.Text & form.BlueDataHex.Text)
+                     ' The saturation strip ends on the hue's own colour; Int drops the last fraction of G.
+                     Assert.Equal({255, 127, 0}, ScreenPixel(form.SatPicture, form.SatPicture.Width - 1, 5))
                  End Sub)
     End Sub
 
