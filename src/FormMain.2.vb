@@ -242,13 +242,15 @@ Partial Public Class FormMain
             GreenDataHex.Text = ColorValue.G.ToString("X2")
             BlueDataHex.Text = ColorValue.B.ToString("X2")
 
+            ' All three HSV bars are set before their boxes: a box that still has the focus from
+            ' typing takes its new text as typed and reads the other two values from their bars.
             HueBar.Value = ColorValue.H
+            SatBar.Value = ColorValue.S
+            ValueBar.Value = ColorValue.V
             HueData.Text = Format(ColorValue.H, "")
             Hue = ColorValue.H
-            SatBar.Value = ColorValue.S
             SatData.Text = Format(ColorValue.S, "")
             Saturation = ColorValue.S
-            ValueBar.Value = ColorValue.V
             ValueData.Text = Format(ColorValue.V, "")
             Brightness = ColorValue.V
 

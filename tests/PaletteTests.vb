@@ -16,6 +16,12 @@ Public Class PaletteTests
                      Raise(form.ColorPalette, "OnMouseClick", LeftButtonAt(560, 600, 1))
                      Assert.Equal({"255", "255", "255"}, RgbBoxes(form))
                      Assert.Equal({255, 255, 255}, RgbBars(form))
+
+                     ' A click after typing a hue, with the focus still in the hue box.
+                     Type(form, form.HueData, "200")
+                     Raise(form.ColorPalette, "OnMouseClick", LeftButtonAt(383, 514, 1))
+                     Assert.Equal({"255", "128", "128"}, RgbBoxes(form))
+                     Assert.Equal({0, 50, 100}, {form.HueBar.Value, form.SatBar.Value, form.ValueBar.Value})
                  End Sub)
     End Sub
 
