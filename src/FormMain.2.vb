@@ -260,6 +260,7 @@ Partial Public Class FormMain
             MakeColorPalette()
             GraPicture1.DrawArc(Pens.Black, X, Y, 6, 6, 0, 360)
         End If
+        GraPicture1.Dispose()
 
     End Sub
 
@@ -340,11 +341,11 @@ Partial Public Class FormMain
             X = 255
             Dim Y As Integer
             Y = 514 - I
-            GraPicture1.FillRectangle( _
-                New System.Drawing.SolidBrush( _
+            Using CellBrush As New System.Drawing.SolidBrush( _
                     System.Drawing.ColorTranslator.FromOle( _
-                    RGB(ColorValue.R, ColorValue.G, ColorValue.B))), _
-                    X, Y, 4, 4)
+                    RGB(ColorValue.R, ColorValue.G, ColorValue.B)))
+                GraPicture1.FillRectangle(CellBrush, X, Y, 4, 4)
+            End Using
             ' J is the darkening factor for each cell. It stays within 2 of the cell's X, so a
             ' cell shows close to what a click on it returns. Cells from X=251 down to X=3 are
             ' drawn.
@@ -354,11 +355,11 @@ Partial Public Class FormMain
                 TempColorValue.G = CInt(CDbl(ColorValue.G / 255) * CDbl(J))
                 TempColorValue.B = CInt(CDbl(ColorValue.B / 255) * CDbl(J))
                 X = X - 4
-                GraPicture1.FillRectangle( _
-                    New System.Drawing.SolidBrush( _
+                Using CellBrush As New System.Drawing.SolidBrush( _
                         System.Drawing.ColorTranslator.FromOle( _
-                        RGB(TempColorValue.R, TempColorValue.G, TempColorValue.B))), _
-                        X, Y, 4, 4)
+                        RGB(TempColorValue.R, TempColorValue.G, TempColorValue.B)))
+                    GraPicture1.FillRectangle(CellBrush, X, Y, 4, 4)
+                End Using
                 J = J - 4
             Loop Until J < 4
             X = 255
@@ -369,15 +370,16 @@ Partial Public Class FormMain
                 TempColorValue.G = CInt(((255 - CDbl(ColorValue.G)) / 255) * (J - 255) + CDbl(ColorValue.G))
                 TempColorValue.B = CInt(((255 - CDbl(ColorValue.B)) / 255) * (J - 255) + CDbl(ColorValue.B))
                 X = X + 4
-                GraPicture1.FillRectangle( _
-                        New System.Drawing.SolidBrush( _
-                            System.Drawing.ColorTranslator.FromOle( _
-                            RGB(TempColorValue.R, TempColorValue.G, TempColorValue.B))), _
-                            X, Y, 4, 4)
+                Using CellBrush As New System.Drawing.SolidBrush( _
+                        System.Drawing.ColorTranslator.FromOle( _
+                        RGB(TempColorValue.R, TempColorValue.G, TempColorValue.B)))
+                    GraPicture1.FillRectangle(CellBrush, X, Y, 4, 4)
+                End Using
                 J = J + 4
             Loop Until J > 508
             I = I + 4
         Loop Until I > 512
+        GraPicture1.Dispose()
 
     End Sub
 

@@ -34,9 +34,12 @@ Partial Public Class FormMain
             Y = 0
             ' RGB packs red into the low byte, the order FromOle reads, so the brush gets the
             ' intended colour.
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(Red, 0, 0))), X, Y, Width, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Red, 0, 0)))
+                FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
+            End Using
             Red = Red + 1
         Next Blackness
+        FormGraphics.Dispose()
 
     End Sub
 
@@ -63,9 +66,12 @@ Partial Public Class FormMain
         For Blackness = 0 To GreenPicture.Width - 2 Step GreenPicture.Width / 255
             X = Blackness
             Y = 0
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(0, Green, 0))), X, Y, Width, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, Green, 0)))
+                FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
+            End Using
             Green = Green + 1
         Next Blackness
+        FormGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -91,9 +97,12 @@ Partial Public Class FormMain
         For Blackness = 0 To BluePicture.Width - 2 Step BluePicture.Width / 255
             X = Blackness
             Y = 0
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Blue))), X, Y, Width, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Blue)))
+                FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
+            End Using
             Blue = Blue + 1
         Next Blackness
+        FormGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -124,9 +133,12 @@ Partial Public Class FormMain
             Ahue = HSVtoRGB(Hue, 100, 100)
             ' Bands are 2 pixels wide, so neighbours overlap and leave no gaps whenever the step
             ' is 2 pixels or less.
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(Ahue.R, Ahue.G, Ahue.B))), X, Y, 2, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Ahue.R, Ahue.G, Ahue.B)))
+                FormGraphics.FillRectangle(BandBrush, X, Y, 2, Height)
+            End Using
             Hue = Hue + 1
         Next Blackness
+        FormGraphics.Dispose()
     End Sub
 
 
@@ -235,8 +247,11 @@ Partial Public Class FormMain
 
             ' Int drops the fraction before RGB. Bands are 3 pixels wide, so the rounding of X
             ' leaves no gaps.
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(Int(Red), Int(Green), Int(Blue)))), X, Y, 3, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Int(Red), Int(Green), Int(Blue))))
+                FormGraphics.FillRectangle(BandBrush, X, Y, 3, Height)
+            End Using
         Next Blackness
+        FormGraphics.Dispose()
     End Sub
 
     ''' <summary>
@@ -260,9 +275,12 @@ Partial Public Class FormMain
         For Blackness = 0 To ValuePicture.Width - 2 Step ValuePicture.Width / 255
             X = Blackness
             Y = 0
-            FormGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(Bright, Bright, Bright))), X, Y, 2, Height)
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Bright, Bright, Bright)))
+                FormGraphics.FillRectangle(BandBrush, X, Y, 2, Height)
+            End Using
             Bright = Bright + 1
         Next Blackness
+        FormGraphics.Dispose()
     End Sub
 
 
