@@ -422,7 +422,6 @@ Partial Public Class FormMain
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox1.Click
         Dim com_string As String
-        Dim Code As String
 
 
         ' X2 pads each channel to two upper-case digits, so the code is always six characters.
@@ -442,7 +441,6 @@ Partial Public Class FormMain
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox2.Click
         Dim com_string As String
-        Dim Code As String
 
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
@@ -459,7 +457,6 @@ Partial Public Class FormMain
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox3.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -476,7 +473,6 @@ Partial Public Class FormMain
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox4.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -492,7 +488,6 @@ Partial Public Class FormMain
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox5.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -508,7 +503,6 @@ Partial Public Class FormMain
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox6.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -524,7 +518,6 @@ Partial Public Class FormMain
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox7.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -540,7 +533,6 @@ Partial Public Class FormMain
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox8.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -556,7 +548,6 @@ Partial Public Class FormMain
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox9.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -572,7 +563,6 @@ Partial Public Class FormMain
     Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox10.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -588,7 +578,6 @@ Partial Public Class FormMain
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox11.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -604,7 +593,6 @@ Partial Public Class FormMain
     Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox12.Click
         Dim com_string As String
-        Dim Code As String
 
         com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
                      Picked.B.ToString("X2")
@@ -685,17 +673,12 @@ Partial Public Class FormMain
     ''' Takes a typed hex value for red.
     ''' </summary>
     Private Sub RedDataHex_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedDataHex.TextChanged
-        Dim TestNumber As Integer = 48
-        Dim LowerNumber As Integer = 97
-        Dim UpperNumber As Integer = 65
         Dim MyLength As Integer
         Dim DecValue As Integer
         Dim InString As String
         Dim TestString As String
         Dim Index As Integer
         Dim CompileString As String
-        Dim TestByte As Byte
-        Dim Value As Integer
 
         If Initialized = False Then
             Exit Sub
