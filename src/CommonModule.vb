@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.FileIO
 Module CommonModule
     ''' <summary>
     ''' One record holds every color model; each converter fills only its own input and output

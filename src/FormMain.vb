@@ -1,12 +1,3 @@
-#Region "Imports and Option"
-
-Imports System.Math                     ', and opt strict
-Imports System.Drawing.Color            ', and opt strict
-Imports System.Drawing.SystemColors     ', et alia
-Imports System.Windows.Forms.Control    'opt strict
-
-#End Region
-
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
