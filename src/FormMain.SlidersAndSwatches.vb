@@ -421,13 +421,9 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox1.Click
-        Dim com_string As String
-
-
         ' X2 pads each channel to two upper-case digits, so the code is always six characters.
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox1.Text = com_string
+        TextBox1.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox1R.Text = Format(Picked.R, "")
         TextBox1G.Text = Format(Picked.G, "")
         TextBox1B.Text = Format(Picked.B, "")
@@ -440,12 +436,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox2.Click
-        Dim com_string As String
-
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox2.Text = com_string
+        TextBox2.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox2R.Text = Format(Picked.R, "")
         TextBox2G.Text = Format(Picked.G, "")
         TextBox2B.Text = Format(Picked.B, "")
@@ -456,11 +448,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox3.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox3.Text = com_string
+        TextBox3.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox3R.Text = Format(Picked.R, "")
         TextBox3G.Text = Format(Picked.G, "")
         TextBox3B.Text = Format(Picked.B, "")
@@ -472,11 +461,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox4.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox4.Text = com_string
+        TextBox4.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox4R.Text = Format(Picked.R, "")
         TextBox4G.Text = Format(Picked.G, "")
         TextBox4B.Text = Format(Picked.B, "")
@@ -487,11 +473,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox5.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox5.Text = com_string
+        TextBox5.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox5R.Text = Format(Picked.R, "")
         TextBox5G.Text = Format(Picked.G, "")
         TextBox5B.Text = Format(Picked.B, "")
@@ -502,11 +485,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox6.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox6.Text = com_string
+        TextBox6.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox6R.Text = Format(Picked.R, "")
         TextBox6G.Text = Format(Picked.G, "")
         TextBox6B.Text = Format(Picked.B, "")
@@ -517,11 +497,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox7.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox7.Text = com_string
+        TextBox7.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox7R.Text = Format(Picked.R, "")
         TextBox7G.Text = Format(Picked.G, "")
         TextBox7B.Text = Format(Picked.B, "")
@@ -532,11 +509,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox8.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox8.Text = com_string
+        TextBox8.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox8R.Text = Format(Picked.R, "")
         TextBox8G.Text = Format(Picked.G, "")
         TextBox8B.Text = Format(Picked.B, "")
@@ -547,11 +521,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox9.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox9.Text = com_string
+        TextBox9.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                        Picked.B.ToString("X2")
         TextBox9R.Text = Format(Picked.R, "")
         TextBox9G.Text = Format(Picked.G, "")
         TextBox9B.Text = Format(Picked.B, "")
@@ -562,11 +533,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox10.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox10.Text = com_string
+        TextBox10.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                         Picked.B.ToString("X2")
         TextBox10R.Text = Format(Picked.R, "")
         TextBox10G.Text = Format(Picked.G, "")
         TextBox10B.Text = Format(Picked.B, "")
@@ -577,11 +545,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox11.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox11.Text = com_string
+        TextBox11.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                         Picked.B.ToString("X2")
         TextBox11R.Text = Format(Picked.R, "")
         TextBox11G.Text = Format(Picked.G, "")
         TextBox11B.Text = Format(Picked.B, "")
@@ -592,11 +557,8 @@ Partial Public Class FormMain
 
     Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles PictureBox12.Click
-        Dim com_string As String
-
-        com_string = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
-                     Picked.B.ToString("X2")
-        TextBox12.Text = com_string
+        TextBox12.Text = Picked.R.ToString("X2") + Picked.G.ToString("X2") + _
+                         Picked.B.ToString("X2")
         TextBox12R.Text = Format(Picked.R, "")
         TextBox12G.Text = Format(Picked.G, "")
         TextBox12B.Text = Format(Picked.B, "")

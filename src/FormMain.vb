@@ -325,9 +325,7 @@ Partial Public Class FormMain
 
         I = 0
         Do
-            Dim tmp As Double
-            tmp = CDbl(I / 512)
-            ColorValue = SetColor(tmp)
+            ColorValue = SetColor(I / 512)
             Dim X As Integer
             X = 255
             Dim Y As Integer
@@ -342,9 +340,9 @@ Partial Public Class FormMain
             ' drawn.
             J = 253
             Do
-                TempColorValue.R = CInt(CDbl(ColorValue.R / 255) * CDbl(J))
-                TempColorValue.G = CInt(CDbl(ColorValue.G / 255) * CDbl(J))
-                TempColorValue.B = CInt(CDbl(ColorValue.B / 255) * CDbl(J))
+                TempColorValue.R = CInt(ColorValue.R / 255 * J)
+                TempColorValue.G = CInt(ColorValue.G / 255 * J)
+                TempColorValue.B = CInt(ColorValue.B / 255 * J)
                 X = X - 4
                 Using CellBrush As New System.Drawing.SolidBrush( _
                         System.Drawing.ColorTranslator.FromOle( _
@@ -357,9 +355,9 @@ Partial Public Class FormMain
             ' The lightening side mirrors this and draws cells from X=259 to X=507.
             J = 257
             Do
-                TempColorValue.R = CInt(((255 - CDbl(ColorValue.R)) / 255) * (J - 255) + CDbl(ColorValue.R))
-                TempColorValue.G = CInt(((255 - CDbl(ColorValue.G)) / 255) * (J - 255) + CDbl(ColorValue.G))
-                TempColorValue.B = CInt(((255 - CDbl(ColorValue.B)) / 255) * (J - 255) + CDbl(ColorValue.B))
+                TempColorValue.R = CInt(((255 - ColorValue.R) / 255) * (J - 255) + ColorValue.R)
+                TempColorValue.G = CInt(((255 - ColorValue.G) / 255) * (J - 255) + ColorValue.G)
+                TempColorValue.B = CInt(((255 - ColorValue.B) / 255) * (J - 255) + ColorValue.B)
                 X = X + 4
                 Using CellBrush As New System.Drawing.SolidBrush( _
                         System.Drawing.ColorTranslator.FromOle( _
@@ -390,22 +388,22 @@ Partial Public Class FormMain
 
         If value <= 51 Then
             ColV.R = 255
-            ColV.G = CInt(Int(CDbl(value / 51) * 255))
+            ColV.G = CInt(Int(value / 51 * 255))
             ColV.B = 0
         ElseIf value > 51 And value <= 102 Then
-            ColV.R = CInt(Int(CDbl((102 - value) / 51) * 255))
+            ColV.R = CInt(Int((102 - value) / 51 * 255))
             ColV.G = 255
             ColV.B = 0
         ElseIf value > 102 And value <= 153 Then
             ColV.R = 0
             ColV.G = 255
-            ColV.B = CInt(Int(CDbl((value - 102) / 51) * 255))
+            ColV.B = CInt(Int((value - 102) / 51 * 255))
         ElseIf value > 153 And value <= 204 Then
             ColV.R = 0
-            ColV.G = CInt(Int(CDbl((204 - value) / 51) * 255))
+            ColV.G = CInt(Int((204 - value) / 51 * 255))
             ColV.B = 255
         Else
-            ColV.R = CInt(Int(CDbl((value - 204) / 51) * 255))
+            ColV.R = CInt(Int((value - 204) / 51 * 255))
             ColV.G = 0
             ColV.B = 255
         End If
@@ -425,49 +423,31 @@ Partial Public Class FormMain
 
     Private Sub WriteColor(ByVal col As ColorData)
 
-        Dim S As String
-
-        S = Format(col.R, "")
-        TextRed.Text = S
-        S = Format(col.G, "")
-        TextGreen.Text = S
-        S = Format(col.B, "")
-        TextBlue.Text = S
-        S = col.R.ToString("X2")
-        TextRedHex.Text = S
-        S = col.G.ToString("X2")
-        TextGreenHex.Text = S
-        S = col.B.ToString("X2")
-        TextBlueHex.Text = S
+        TextRed.Text = Format(col.R, "")
+        TextGreen.Text = Format(col.G, "")
+        TextBlue.Text = Format(col.B, "")
+        TextRedHex.Text = col.R.ToString("X2")
+        TextGreenHex.Text = col.G.ToString("X2")
+        TextBlueHex.Text = col.B.ToString("X2")
 
         ' col is overwritten by each conversion, and the next step reads R, G and B from that
         ' result. Each converter therefore has to carry R, G and B through for the later
         ' conversions and Picked to stay correct.
         col = RGBtoCMYK(col.R, col.G, col.B)
-        S = Format(col.C, "")
-        TextCyan.Text = S
-        S = Format(col.M, "")
-        TextMagenta.Text = S
-        S = Format(col.Y, "")
-        TextYellow.Text = S
-        S = Format(col.K, "")
-        TextBlack.Text = S
+        TextCyan.Text = Format(col.C, "")
+        TextMagenta.Text = Format(col.M, "")
+        TextYellow.Text = Format(col.Y, "")
+        TextBlack.Text = Format(col.K, "")
 
         col = RGBtoHSV(col.R, col.G, col.B)
-        S = Format(col.H, "")
-        TextHue.Text = S
-        S = Format(col.S, "")
-        TextSaturation.Text = S
-        S = Format(col.V, "")
-        TextValue.Text = S
+        TextHue.Text = Format(col.H, "")
+        TextSaturation.Text = Format(col.S, "")
+        TextValue.Text = Format(col.V, "")
 
         col = RGBtoYCrCb(col.R, col.G, col.B)
-        S = Format(col.Yc, "")
-        TextBrightness.Text = S
-        S = Format(col.Cr, "")
-        TextColor_r.Text = S
-        S = Format(col.Cb, "")
-        TextColor_b.Text = S
+        TextBrightness.Text = Format(col.Yc, "")
+        TextColor_r.Text = Format(col.Cr, "")
+        TextColor_b.Text = Format(col.Cb, "")
 
         ' Picked holds the last colour written, and the timer uses it to restore the sample after
         ' a repaint.
