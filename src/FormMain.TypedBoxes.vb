@@ -68,21 +68,21 @@ next_char:
         GreenData.Text = Format$(value)
         GreenBar.Value = value
 
-        picked.g = value
+        Picked.G = value
 
-        WriteColor(picked)
-        ' picked is replaced with the converted result, and its h, s and v then drive the HSV
+        WriteColor(Picked)
+        ' Picked is replaced with the converted result, and its h, s and v then drive the HSV
         ' controls.
-        picked = RGBtoHSV(picked.r, picked.g, picked.b)
-        HueBar.Value = picked.h
-        SatBar.Value = picked.s
-        ValueBar.Value = picked.v
+        Picked = RGBtoHSV(Picked.R, Picked.G, Picked.B)
+        HueBar.Value = Picked.H
+        SatBar.Value = Picked.S
+        ValueBar.Value = Picked.V
 
 
 
-        HueData.Text = Format$(picked.h)
-        SatData.Text = Format$(picked.s)
-        ValueData.Text = Format$(picked.v)
+        HueData.Text = Format$(Picked.H)
+        SatData.Text = Format$(Picked.S)
+        ValueData.Text = Format$(Picked.V)
 
         If entry_len > 0 Then
             ' Rewriting Text moves the caret to the start, so it is put back after the last
@@ -124,18 +124,18 @@ next_char:
             BlueDataHex.Text = work.ToString("X2")
             BlueBar.Value = work
 
-            picked.b = work
+            Picked.B = work
 
-            WriteColor(picked)
+            WriteColor(Picked)
 
-            picked = RGBtoHSV(picked.r, picked.g, picked.b)
-            HueBar.Value = picked.h
-            SatBar.Value = picked.s
-            ValueBar.Value = picked.v
+            Picked = RGBtoHSV(Picked.R, Picked.G, Picked.B)
+            HueBar.Value = Picked.H
+            SatBar.Value = Picked.S
+            ValueBar.Value = Picked.V
 
-            HueData.Text = Format$(picked.h)
-            SatData.Text = Format$(picked.s)
-            ValueData.Text = Format$(picked.v)
+            HueData.Text = Format$(Picked.H)
+            SatData.Text = Format$(Picked.S)
+            ValueData.Text = Format$(Picked.V)
 
         Else
             entry_len = entry_len - 1
@@ -202,18 +202,18 @@ next_char:
         BlueData.Text = Format$(value)
         BlueBar.Value = value
 
-        picked.b = value
+        Picked.B = value
 
-        WriteColor(picked)
-        picked = RGBtoHSV(picked.r, picked.g, picked.b)
-        HueBar.Value = picked.h
-        SatBar.Value = picked.s
-        ValueBar.Value = picked.v
+        WriteColor(Picked)
+        Picked = RGBtoHSV(Picked.R, Picked.G, Picked.B)
+        HueBar.Value = Picked.H
+        SatBar.Value = Picked.S
+        ValueBar.Value = Picked.V
 
 
-        HueData.Text = Format$(picked.h)
-        SatData.Text = Format$(picked.s)
-        ValueData.Text = Format$(picked.v)
+        HueData.Text = Format$(Picked.H)
+        SatData.Text = Format$(Picked.S)
+        ValueData.Text = Format$(Picked.V)
 
         If entry_len > 0 Then
             BlueDataHex.SelectionStart = entry_len
@@ -268,20 +268,20 @@ next_char:
         ' Writing the parsed value back trims the text, so "007" becomes "7".
         HueData.Text = Format$(Hue)
 
-        picked = HSVtoRGB(Hue, Saturation, Brightness)
+        Picked = HSVtoRGB(Hue, Saturation, Brightness)
         ' These writes fire the other boxes' handlers, which stop at the ActiveControl check
         ' because this box has focus.
-        RedBar.Value = picked.r
-        RedData.Text = Format$(picked.r)
-        GreenBar.Value = picked.g
-        GreenData.Text = Format$(picked.g)
-        BlueBar.Value = picked.b
-        BlueData.Text = Format$(picked.b)
+        RedBar.Value = Picked.R
+        RedData.Text = Format$(Picked.R)
+        GreenBar.Value = Picked.G
+        GreenData.Text = Format$(Picked.G)
+        BlueBar.Value = Picked.B
+        BlueData.Text = Format$(Picked.B)
         ' X2 gives two upper-case hex digits, so 10 becomes "0A".
-        RedDataHex.Text = picked.r.ToString("X2")
-        GreenDataHex.Text = picked.g.ToString("X2")
-        BlueDataHex.Text = picked.b.ToString("X2")
-        WriteColor(picked)
+        RedDataHex.Text = Picked.R.ToString("X2")
+        GreenDataHex.Text = Picked.G.ToString("X2")
+        BlueDataHex.Text = Picked.B.ToString("X2")
+        WriteColor(Picked)
 
 gotit:
         ' The text is read again because it may have just been shortened.
@@ -336,17 +336,17 @@ gotit:
 
         SatData.Text = Format$(Saturation)
 
-        picked = HSVtoRGB(Hue, Saturation, Brightness)
-        RedBar.Value = picked.r
-        RedData.Text = Format$(picked.r)
-        GreenBar.Value = picked.g
-        GreenData.Text = Format$(picked.g)
-        BlueBar.Value = picked.b
-        BlueData.Text = Format$(picked.b)
-        RedDataHex.Text = picked.r.ToString("X2")
-        GreenDataHex.Text = picked.g.ToString("X2")
-        BlueDataHex.Text = picked.b.ToString("X2")
-        WriteColor(picked)
+        Picked = HSVtoRGB(Hue, Saturation, Brightness)
+        RedBar.Value = Picked.R
+        RedData.Text = Format$(Picked.R)
+        GreenBar.Value = Picked.G
+        GreenData.Text = Format$(Picked.G)
+        BlueBar.Value = Picked.B
+        BlueData.Text = Format$(Picked.B)
+        RedDataHex.Text = Picked.R.ToString("X2")
+        GreenDataHex.Text = Picked.G.ToString("X2")
+        BlueDataHex.Text = Picked.B.ToString("X2")
+        WriteColor(Picked)
 
 gotit:
         workstr = SatData.Text
@@ -400,17 +400,17 @@ gotit:
 
         ValueData.Text = Format$(Brightness)
 
-        picked = HSVtoRGB(Hue, Saturation, Brightness)
-        RedBar.Value = picked.r
-        RedData.Text = Format$(picked.r)
-        GreenBar.Value = picked.g
-        GreenData.Text = Format$(picked.g)
-        BlueBar.Value = picked.b
-        BlueData.Text = Format$(picked.b)
-        RedDataHex.Text = picked.r.ToString("X2")
-        GreenDataHex.Text = picked.g.ToString("X2")
-        BlueDataHex.Text = picked.b.ToString("X2")
-        WriteColor(picked)
+        Picked = HSVtoRGB(Hue, Saturation, Brightness)
+        RedBar.Value = Picked.R
+        RedData.Text = Format$(Picked.R)
+        GreenBar.Value = Picked.G
+        GreenData.Text = Format$(Picked.G)
+        BlueBar.Value = Picked.B
+        BlueData.Text = Format$(Picked.B)
+        RedDataHex.Text = Picked.R.ToString("X2")
+        GreenDataHex.Text = Picked.G.ToString("X2")
+        BlueDataHex.Text = Picked.B.ToString("X2")
+        WriteColor(Picked)
 
 gotit:
         workstr = ValueData.Text
