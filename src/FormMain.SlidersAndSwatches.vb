@@ -9,7 +9,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub WriteRedPicture()
         Dim FormGraphics As Graphics
-        Dim Blackness As Integer
+        Dim Position As Integer
         Dim Red As Integer
         Dim Width As Integer
         Dim X As Integer
@@ -29,8 +29,8 @@ Partial Public Class FormMain
         ' The Integer loop variable makes the step a whole number. With width 512 the step is 2
         ' and X runs 0, 2 ... 510, giving 256 bands, so Red ends at 255 and stays a valid RGB
         ' argument.
-        For Blackness = 0 To RedPicture.Width - 2 Step RedPicture.Width / 255
-            X = Blackness
+        For Position = 0 To RedPicture.Width - 2 Step RedPicture.Width / 255
+            X = Position
             Y = 0
             ' RGB packs red into the low byte, the order FromOle reads, so the brush gets the
             ' intended colour.
@@ -38,7 +38,7 @@ Partial Public Class FormMain
                 FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
             End Using
             Red = Red + 1
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
 
     End Sub
@@ -48,7 +48,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub WriteGreenPicture()
         Dim FormGraphics As Graphics
-        Dim Blackness As Integer
+        Dim Position As Integer
         Dim Green As Integer
         Dim Width As Integer
         Dim X As Integer
@@ -63,14 +63,14 @@ Partial Public Class FormMain
         Y = 0
         Height = GreenPicture.Height
 
-        For Blackness = 0 To GreenPicture.Width - 2 Step GreenPicture.Width / 255
-            X = Blackness
+        For Position = 0 To GreenPicture.Width - 2 Step GreenPicture.Width / 255
+            X = Position
             Y = 0
             Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, Green, 0)))
                 FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
             End Using
             Green = Green + 1
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
     End Sub
 
@@ -79,7 +79,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub WriteBluePicture()
         Dim FormGraphics As Graphics
-        Dim Blackness As Integer
+        Dim Position As Integer
         Dim Blue As Integer
         Dim Width As Integer
         Dim X As Integer
@@ -94,14 +94,14 @@ Partial Public Class FormMain
         Y = 0
         Height = BluePicture.Height
 
-        For Blackness = 0 To BluePicture.Width - 2 Step BluePicture.Width / 255
-            X = Blackness
+        For Position = 0 To BluePicture.Width - 2 Step BluePicture.Width / 255
+            X = Position
             Y = 0
             Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Blue)))
                 FormGraphics.FillRectangle(BandBrush, X, Y, Width, Height)
             End Using
             Blue = Blue + 1
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
     End Sub
 
@@ -110,9 +110,9 @@ Partial Public Class FormMain
     ''' changes along the strip.
     ''' </summary>
     Private Sub WriteHuePicture()
-        Dim Ahue As ColorData
+        Dim HueColor As ColorData
         Dim FormGraphics As Graphics
-        Dim Blackness As Double
+        Dim Position As Double
         Dim Hue As Integer
         Dim X As Integer
         Dim Y As Integer
@@ -127,17 +127,17 @@ Partial Public Class FormMain
 
         ' A Double counter keeps the fractional step. With width 720 the step is 2, giving 360
         ' bands with hue 0 to 359.
-        For Blackness = 0 To HuePicture.Width - 2 Step (HuePicture.Width / 360)
-            X = Int(Blackness)
+        For Position = 0 To HuePicture.Width - 2 Step (HuePicture.Width / 360)
+            X = Int(Position)
             Y = 0
-            Ahue = HSVtoRGB(Hue, 100, 100)
+            HueColor = HSVtoRGB(Hue, 100, 100)
             ' Bands are 2 pixels wide, so neighbours overlap and leave no gaps whenever the step
             ' is 2 pixels or less.
-            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Ahue.R, Ahue.G, Ahue.B)))
+            Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(HueColor.R, HueColor.G, HueColor.B)))
                 FormGraphics.FillRectangle(BandBrush, X, Y, 2, Height)
             End Using
             Hue = Hue + 1
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
     End Sub
 
@@ -146,9 +146,9 @@ Partial Public Class FormMain
     ''' Paints a strip from white to the pure colour of the hue slider's current value.
     ''' </summary>
     Private Sub WriteSatPicture()
-        Dim Ahue As ColorData
+        Dim HueColor As ColorData
         Dim FormGraphics As Graphics
-        Dim Blackness As Double
+        Dim Position As Double
         Dim Red As Double
         Dim Green As Double
         Dim Blue As Double
@@ -165,11 +165,11 @@ Partial Public Class FormMain
 
         Hue = HueBar.Value
 
-        Ahue = HSVtoRGB(Hue, 100, 100)
+        HueColor = HSVtoRGB(Hue, 100, 100)
 
-        Red = Ahue.R
-        Green = Ahue.G
-        Blue = Ahue.B
+        Red = HueColor.R
+        Green = HueColor.G
+        Blue = HueColor.B
 
         ' The strongest channel of the pure hue is never lowered below; only the other two fall.
         ' On a tie the later channel counts as strongest: red wins only when it is strictly above
@@ -207,9 +207,9 @@ Partial Public Class FormMain
         Y = 0
         Height = SatPicture.Height
 
-        For Blackness = 0 To SatPicture.Width - 2 Step (SatPicture.Width / 255)
+        For Position = 0 To SatPicture.Width - 2 Step (SatPicture.Width / 255)
             ' Assigning the Double to an Integer rounds to the nearest pixel.
-            X = Blackness
+            X = Position
             Y = 0
 
             Select Case Max
@@ -250,16 +250,16 @@ Partial Public Class FormMain
             Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Int(Red), Int(Green), Int(Blue))))
                 FormGraphics.FillRectangle(BandBrush, X, Y, 3, Height)
             End Using
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
     End Sub
 
     ''' <summary>
     ''' Paints a grey ramp from black upward, one shade per step.
     ''' </summary>
-    Private Sub WriteBrightePicture()
+    Private Sub WriteValuePicture()
         Dim FormGraphics As Graphics
-        Dim Blackness As Integer
+        Dim Position As Integer
         Dim Bright As Integer
         Dim X As Integer
         Dim Y As Integer
@@ -272,14 +272,14 @@ Partial Public Class FormMain
         Height = ValuePicture.Height
 
         ' The Integer counter rounds the step, as in the RGB strips.
-        For Blackness = 0 To ValuePicture.Width - 2 Step ValuePicture.Width / 255
-            X = Blackness
+        For Position = 0 To ValuePicture.Width - 2 Step ValuePicture.Width / 255
+            X = Position
             Y = 0
             Using BandBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Bright, Bright, Bright)))
                 FormGraphics.FillRectangle(BandBrush, X, Y, 2, Height)
             End Using
             Bright = Bright + 1
-        Next Blackness
+        Next Position
         FormGraphics.Dispose()
     End Sub
 

@@ -137,7 +137,7 @@ Partial Public Class FormMain
         WriteBluePicture()
         WriteHuePicture()
         WriteSatPicture()
-        WriteBrightePicture()
+        WriteValuePicture()
 
     End Sub
 
@@ -184,17 +184,17 @@ Partial Public Class FormMain
             X = e.X
             Dim Y As Integer
             Y = e.Y
-            Dim tmp As Double
+            Dim HuePosition As Double
             ' Maps the vertical position to the 0..1 hue input used by MakeColorPalette, where
             ' rows run from Y=514 (0) up to Y=2 (1). Clamping keeps clicks above or below the
             ' palette on its end colours.
-            tmp = (514 - Y) / 512
-            If tmp < 0 Then
-                tmp = 0
-            ElseIf tmp > 1 Then
-                tmp = 1
+            HuePosition = (514 - Y) / 512
+            If HuePosition < 0 Then
+                HuePosition = 0
+            ElseIf HuePosition > 1 Then
+                HuePosition = 1
             End If
-            ColorValue = SetColor(tmp)
+            ColorValue = SetColor(HuePosition)
             ' Left of column 255 the hue fades to black, with X=0 black. Right of it the hue
             ' blends toward white, reaching white at X=510. For example, pure red at X=383 gives G
             ' = 255/255*128 = 128.
@@ -272,14 +272,14 @@ Partial Public Class FormMain
             X = e.X
             Dim Y As Integer
             Y = e.Y
-            Dim tmp As Double
-            tmp = (514 - Y) / 512
-            If tmp < 0 Then
-                tmp = 0
-            ElseIf tmp > 1 Then
-                tmp = 1
+            Dim HuePosition As Double
+            HuePosition = (514 - Y) / 512
+            If HuePosition < 0 Then
+                HuePosition = 0
+            ElseIf HuePosition > 1 Then
+                HuePosition = 1
             End If
-            ColorValue = SetColor(tmp)
+            ColorValue = SetColor(HuePosition)
             If X <= 255 Then
                 ColorValue.R = CInt(ColorValue.R / 255 * X)
                 ColorValue.G = CInt(ColorValue.G / 255 * X)
