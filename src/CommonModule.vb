@@ -72,7 +72,7 @@ Module CommonModule
 
     Function RGBtoCMYK(ByVal R As Integer, ByVal G As Integer, ByVal B As Integer) As ColorData
 
-        'pobobrano skĹadowe RGB koloru
+        'pobrano składowe RGB koloru
         Dim RD, GD, BD As Double
         'Conversion is:
         '   K = 1 - max(R, G, B) 
@@ -111,7 +111,7 @@ Module CommonModule
 
     Function CMYKtoRGB(ByVal C As Integer, ByVal M As Integer, ByVal Y As Integer, ByVal K As Integer) As ColorData
 
-        'pobobrano skĹadowe RGB koloru
+        'pobrano składowe RGB koloru
         Dim RD, GD, BD As Double
         'Conversion is:
         '   R = 255 * (1.0 - min(1, C * (1 - K) + K)) 
