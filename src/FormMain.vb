@@ -23,64 +23,62 @@ Partial Public Class FormMain
         Me.Text = My.Application.Info.ProductName & _
                   " V" & Major & "." & Intermediate & "." & Minor
 
-        Dim H As Integer
-        ' Twelve swatch rows share the panel height less 10. For a 610-high panel, Y = 50.2, so
-        ' row 11 starts at CInt(552.2) = 552.
-        H = Panel2.Height - 10
-        Dim Y As Double
-        Y = (H / 12) + 0.2
-        Dim Z As Double
-        Z = 4
+        ' Twelve swatch rows share the panel height less 10. For a 610-high panel, RowHeight =
+        ' 50.2, so row 11 starts at CInt(552.2) = 552.
+        Dim RowHeight As Double
+        RowHeight = ((Panel2.Height - 10) / 12) + 0.2
+        Dim Gap As Double
+        Gap = 4
 
         Dim I As Integer
         I = 0
-        PictureBox1.Top = CInt(Y * I)
+        PictureBox1.Top = CInt(RowHeight * I)
         TextBox1.Top = PictureBox1.Top
-        PanelRGB1.Top = CInt(TextBox1.Top + TextBox1.Height + Z)
+        PanelRGB1.Top = CInt(TextBox1.Top + TextBox1.Height + Gap)
         I = I + 1
-        PictureBox2.Top = CInt(Y * I)
+        PictureBox2.Top = CInt(RowHeight * I)
         TextBox2.Top = PictureBox2.Top
-        PanelRGB2.Top = CInt(TextBox2.Top + TextBox2.Height + Z)
+        PanelRGB2.Top = CInt(TextBox2.Top + TextBox2.Height + Gap)
         I = I + 1
-        PictureBox3.Top = CInt(Y * I)
+        PictureBox3.Top = CInt(RowHeight * I)
         TextBox3.Top = PictureBox3.Top
-        PanelRGB3.Top = CInt(TextBox3.Top + TextBox3.Height + Z)
+        PanelRGB3.Top = CInt(TextBox3.Top + TextBox3.Height + Gap)
         I = I + 1
-        PictureBox4.Top = CInt(Y * I)
+        PictureBox4.Top = CInt(RowHeight * I)
         TextBox4.Top = PictureBox4.Top
-        PanelRGB4.Top = CInt(TextBox4.Top + TextBox4.Height + Z)
+        PanelRGB4.Top = CInt(TextBox4.Top + TextBox4.Height + Gap)
         I = I + 1
-        PictureBox5.Top = CInt(Y * I)
+        PictureBox5.Top = CInt(RowHeight * I)
         TextBox5.Top = PictureBox5.Top
-        PanelRGB5.Top = CInt(TextBox5.Top + TextBox5.Height + Z)
+        PanelRGB5.Top = CInt(TextBox5.Top + TextBox5.Height + Gap)
         I = I + 1
-        PictureBox6.Top = CInt(Y * I)
+        PictureBox6.Top = CInt(RowHeight * I)
         TextBox6.Top = PictureBox6.Top
-        PanelRGB6.Top = CInt(TextBox6.Top + TextBox6.Height + Z)
+        PanelRGB6.Top = CInt(TextBox6.Top + TextBox6.Height + Gap)
         I = I + 1
-        PictureBox7.Top = CInt(Y * I)
+        PictureBox7.Top = CInt(RowHeight * I)
         TextBox7.Top = PictureBox7.Top
-        PanelRGB7.Top = CInt(TextBox7.Top + TextBox7.Height + Z)
+        PanelRGB7.Top = CInt(TextBox7.Top + TextBox7.Height + Gap)
         I = I + 1
-        PictureBox8.Top = CInt(Y * I)
+        PictureBox8.Top = CInt(RowHeight * I)
         TextBox8.Top = PictureBox8.Top
-        PanelRGB8.Top = CInt(TextBox8.Top + TextBox8.Height + Z)
+        PanelRGB8.Top = CInt(TextBox8.Top + TextBox8.Height + Gap)
         I = I + 1
-        PictureBox9.Top = CInt(Y * I)
+        PictureBox9.Top = CInt(RowHeight * I)
         TextBox9.Top = PictureBox9.Top
-        PanelRGB9.Top = CInt(TextBox9.Top + TextBox9.Height + Z)
+        PanelRGB9.Top = CInt(TextBox9.Top + TextBox9.Height + Gap)
         I = I + 1
-        PictureBox10.Top = CInt(Y * I)
+        PictureBox10.Top = CInt(RowHeight * I)
         TextBox10.Top = PictureBox10.Top
-        PanelRGB10.Top = CInt(TextBox10.Top + TextBox10.Height + Z)
+        PanelRGB10.Top = CInt(TextBox10.Top + TextBox10.Height + Gap)
         I = I + 1
-        PictureBox11.Top = CInt(Y * I)
+        PictureBox11.Top = CInt(RowHeight * I)
         TextBox11.Top = PictureBox11.Top
-        PanelRGB11.Top = CInt(TextBox11.Top + TextBox11.Height + Z)
+        PanelRGB11.Top = CInt(TextBox11.Top + TextBox11.Height + Gap)
         I = I + 1
-        PictureBox12.Top = CInt(Y * I)
+        PictureBox12.Top = CInt(RowHeight * I)
         TextBox12.Top = PictureBox12.Top
-        PanelRGB12.Top = CInt(TextBox12.Top + TextBox12.Height + Z)
+        PanelRGB12.Top = CInt(TextBox12.Top + TextBox12.Height + Gap)
 
         RedData.Top = RedBar.Top
         GreenData.Top = GreenBar.Top
